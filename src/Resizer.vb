@@ -1,0 +1,5 @@
+''' <summary>
+''' Held by frmGame in its field rs; the form asks nothing of it.
+''' </summary>
+Public Class Resizer
+End Class
