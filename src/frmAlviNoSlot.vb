@@ -297,7 +297,6 @@ Public Class frmAlviNoSlot
         lblCredits.Text = CStr(Credits) & " €"
         If (CounterBet = 3) Then
             CounterBet = 0
-            Credits += 3
         End If
 
         btnSpin.Enabled = True

@@ -568,7 +568,7 @@ Partial Public Class frmGame
         frmAvatar.Show()
     End Sub
 
-    Private Sub chkSound_CheckedChanged_1(sender As Object, e As EventArgs) Handles chkSound.CheckedChanged
+    Private Sub chkSound_CheckedChanged_1(sender As Object, e As EventArgs)
 
     End Sub
 

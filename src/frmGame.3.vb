@@ -4,7 +4,7 @@ Partial Public Class frmGame
 
     'Richiesto da Progettazione Windows Form
 
-    Private Sub btnGame_Click_1(sender As Object, e As EventArgs) Handles btnGame.Click
+    Private Sub btnGame_Click_1(sender As Object, e As EventArgs)
 
         ' nuova partita
         NLoop = 0
@@ -64,7 +64,7 @@ Partial Public Class frmGame
 
     End Sub
 
-    Private Sub btnEsci_Click_1(sender As Object, e As EventArgs) Handles btnEsci.Click
+    Private Sub btnEsci_Click_1(sender As Object, e As EventArgs)
 
         Dim Esci As Integer
 

@@ -153,7 +153,7 @@ Partial Public Class frmGame
         End If
     End Sub
     'Pulsante Go(Conferma parametri)
-    Private Sub btnGo_Click(sender As Object, e As EventArgs) Handles btnGo.Click
+    Private Sub btnGo_Click(sender As Object, e As EventArgs)
         Me.Refresh()
         gboCommand.Visible = True
         gboGame.Visible = True

@@ -2024,9 +2024,6 @@ L3:
         End Select
     End Function
     Public Sub LangString()
-        ' DefaultLang is set to it-IT on every call, and LangStringSlot and LangStringMain read it
-        ' afterwards.
-        DefaultLang = "it-IT"
         System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(DefaultLang)
         Dim RSM As Resources.ResourceManager = New Resources.ResourceManager("ValdeVan.frmGame", GetType(frmGame).Assembly)
         InfoWinTorneo = RSM.GetString("InfoWinTorneo")
