@@ -283,10 +283,10 @@ Partial Public Class frmGame
 
     Private Sub mnuItemHelp_Click(sender As Object, e As EventArgs) Handles mnuItemHelp.Click
         Dim Help1 As String
-        ' Help.pdf must sit beside the executable. Process.Start opens it with the default PDF
-        ' handler and throws Win32Exception if the file is missing or no handler is registered.
-        Help1 = Application.StartupPath & "\Help.pdf"
-        System.Diagnostics.Process.Start(Help1)
+        ' Help.pdf must sit beside the executable. xdg-open opens it with the default PDF handler;
+        ' Process.Start throws Win32Exception if xdg-open is missing.
+        Help1 = System.IO.Path.Combine(Application.StartupPath, "Help.pdf")
+        System.Diagnostics.Process.Start("xdg-open", """" & Help1 & """")
     End Sub
 
     Private Sub mnuItemLicenza_Click(sender As Object, e As EventArgs) Handles mnuItemLicenza.Click

@@ -88,14 +88,14 @@ Public Class frmRegister
     End Sub
 
     Private Sub btnLicense_Click(sender As Object, e As EventArgs) Handles btnLicense.Click
-        Dim OpenWithNotepad As String = Application.StartupPath & "\Licenza.txt"
-        Process.Start(OpenWithNotepad)
+        Dim OpenWithNotepad As String = System.IO.Path.Combine(Application.StartupPath, "Licenza.txt")
+        Process.Start("xdg-open", """" & OpenWithNotepad & """")
     End Sub
 
     Private Sub btnPurchase_Click(sender As Object, e As EventArgs) Handles btnPurchase.Click
         Dim sURL As String
         sURL = "https://shop.example/loop"
-        Process.Start(sURL)
+        Process.Start("xdg-open", sURL)
     End Sub
 
     Private Sub frmRegister_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
