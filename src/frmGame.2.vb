@@ -321,7 +321,7 @@ Partial Public Class frmGame
         MessageBox.Show(msgRiavvio, MsgTitle, MessageBoxButtons.OK)
     End Sub
 
-    Private Sub txtNome_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtNome_TextChanged(sender As Object, e As EventArgs) Handles txtNome.TextChanged
         If Len(txtNome.Text) > 12 Then
             txtNome.Text = Microsoft.VisualBasic.Left(txtNome.Text, 12)
         End If

@@ -145,6 +145,15 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub PlayerName_IsCutTo12Letters()
+        AtTheTable(
+            Sub()
+                Game.txtNome.Text = "Massimiliano Rossi"
+                Assert.Equal("Massimiliano", Game.txtNome.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LangVerify_OnlyEnglishIsEnglish()
         Assert.Equal("en", LangVerify("english"))
         Assert.Equal("it-IT", LangVerify("italiano"))
