@@ -49,6 +49,7 @@ Public Class JobTests
         FreshRegistry()
         AtTheTable(
             Sub()
+                Game.txtNome.Text = ""
                 Using player As New Punter()
                     Game.btnGo.PerformClick()
                     Assert.Equal(1, player.Notices.Where(Function(n) n = InfoPuntata2).Count())

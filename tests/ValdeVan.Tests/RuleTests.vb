@@ -239,7 +239,7 @@ Public Class RuleTests
                 Assert.False(Game.gboInput.Visible)
                 Assert.False(Game.mnuGameTool.Enabled)
                 Assert.True(ValdeVan.My.Forms.frmRegister.Visible)
-                ValdeVan.My.Forms.frmRegister.Close()
+                ValdeVan.My.Forms.frmRegister.Dispose()
                 Game.WindowState = FormWindowState.Normal
             End Sub)
         FreshRegistry()
