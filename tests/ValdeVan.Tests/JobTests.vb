@@ -218,6 +218,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Help_OpensHelpPdfBesideTheProgram()
+        FreshRegistry()
         FakeOpener()
         AtTheTable(Sub() Game.mnuItemHelp.PerformClick())
         Dim help As String = Opened()
@@ -227,6 +228,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub About_ShowsTitleAndVersion()
+        FreshRegistry()
         AtTheTable(
             Sub()
                 Game.mnuItemAbout.PerformClick()
@@ -241,6 +243,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Registration_RefusesAWrongSerialAndOpensLicenceAndShop()
+        FreshRegistry()
         FakeOpener()
         Dim ini As String = IO.Path.Combine(Application.StartupPath, "License.ini")
         Dim before As String = IO.File.ReadAllText(ini)

@@ -146,6 +146,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub PlayerName_IsCutTo12Letters()
+        FreshRegistry()
         AtTheTable(
             Sub()
                 Game.txtNome.Text = "Massimiliano Rossi"
@@ -227,6 +228,7 @@ Public Class RuleTests
         Assert.Equal(1, DRes)
         ValdeVan.My.Computer.Registry.SetValue(Settings, "FirstRun", Today.AddDays(-30).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture))
         Assert.True(ExpireTrialVerify())
+        FreshRegistry()
     End Sub
 
     <Fact>
