@@ -43,9 +43,8 @@ Module modKeyCode
     ''' </summary>
     Public Function getMacAddress() As String
         For Each nic As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces()
-            If nic.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso nic.GetPhysicalAddress().ToString() <> "" Then
-                Return nic.GetPhysicalAddress().ToString()
-            End If
+            Dim address As String = nic.GetPhysicalAddress().ToString()
+            If nic.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso address <> "" Then Return address
         Next
         Return ""
     End Function
