@@ -1,11 +1,10 @@
 Imports System.Runtime.ExceptionServices
 ''' <summary>
-''' Plays the person in front of the program: answers frmInput with a bet and each message box
-''' with the given answer, from a timer that ticks inside the program's modal dialogs.
+''' Plays the person in front of the program: answers frmInput with the smallest bet, 10, and each
+''' message box with the given answer, from a timer that ticks inside the program's modal dialogs.
 ''' </summary>
 Friend Class Punter
     Implements IDisposable
-    Public Bet As String = "10"
     Public Answer As DialogResult = DialogResult.Yes
     ''' <summary>The titles of the message boxes answered, in order.</summary>
     Public ReadOnly Questions As New List(Of String)
@@ -28,7 +27,7 @@ Friend Class Punter
             If Not shown.Visible Then Continue For
             If TypeOf shown Is frmInput Then
                 Dim input As frmInput = shown
-                input.cboPosta.SelectedItem = Bet
+                input.cboPosta.SelectedItem = "10"
                 input.btnGo.PerformClick()
             ElseIf shown.GetType().Name = "MessageBoxForm" Then
                 Questions.Add(shown.Text)
