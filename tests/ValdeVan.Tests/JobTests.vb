@@ -47,18 +47,13 @@ Public Class JobTests
     <Fact>
     Public Sub PlayHand_PaysTheWholeBankToOneWinner()
         FreshRegistry()
-        AtTheTable(
-            Sub()
-                Game.txtNome.Text = ""
-                Using player As New Punter()
-                    Game.btnGo.PerformClick()
-                    Assert.Equal(1, player.Notices.Where(Function(n) n = InfoPuntata2).Count())
-                    Assert.NotEmpty(player.Questions)
-                    Assert.All(player.Questions, Sub(title) Assert.Equal(MsgTitle, title))
-                End Using
+        AfterAWonHand(DialogResult.Yes,
+            Sub(player)
+                Assert.Equal(1, player.Notices.Where(Function(n) n = InfoPuntata2).Count())
+                Assert.NotEmpty(player.Questions)
+                Assert.All(player.Questions, Sub(title) Assert.Equal(MsgTitle, title))
                 Assert.Equal("Anonymous", lbl(0).Text)
                 Assert.Equal(2, NPlayer)
-                Assert.Equal(0, Banco)
                 AssertMoneyKept()
                 Assert.Single(Enumerable.Range(0, NPlayer + 1).Where(Function(i) lblGame(i).Visible AndAlso lblGame(i).Text = lblGameWin))
                 ' Seat i shows G(2i+2) for a name ending in a or e, G(2i+1) otherwise, and G2 or G1
@@ -75,11 +70,8 @@ Public Class JobTests
     <Fact>
     Public Sub ScoreTable_KeepsTheBestPotAndIsReset()
         FreshRegistry()
-        AtTheTable(
-            Sub()
-                Using player As New Punter With {.Answer = DialogResult.No}
-                    Game.btnGo.PerformClick()
-                End Using
+        AfterAWonHand(DialogResult.No,
+            Sub(player)
                 Dim best As Integer = Enumerable.Range(0, NPlayer + 1).OrderByDescending(Function(i) Pot(i)).ThenByDescending(Function(i) i).First()
                 Assert.True(Game.gboScore.Visible)
                 Assert.Equal(lbl(best).Text, Game.lblPrimo.Text)

@@ -91,6 +91,27 @@ Friend Module Table
     End Sub
 
     ''' <summary>
+    ''' Plays a hand with no name given, at a new table each time, until one ends with the bank paid
+    ''' to a winner (a hand may also end with all the money in the bank), then runs check there.
+    ''' </summary>
+    Public Sub AfterAWonHand(ByVal answer As DialogResult, ByVal check As Action(Of Punter))
+        Dim won As Boolean = False
+        For attempt As Integer = 1 To 3
+            AtTheTable(
+                Sub()
+                    Game.txtNome.Text = ""
+                    Using player As New Punter With {.Answer = answer}
+                        Game.btnGo.PerformClick()
+                        won = Banco = 0
+                        If won Then check(player)
+                    End Using
+                End Sub)
+            If won Then Return
+        Next
+        Assert.True(won)
+    End Sub
+
+    ''' <summary>
     ''' The pots of the seats in play and the bank hold all the money the table started with.
     ''' </summary>
     Public Sub AssertMoneyKept()
