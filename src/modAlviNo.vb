@@ -661,33 +661,36 @@ E:
                 Min = i
             End If
         Next
+        ' Each place takes the name and score of the entry its scan picked, as stored before any
+        ' place was reassigned.
+        Dim NomeNT() As String = {PGiocatore1, PGiocatore2, PGiocatore3}
         Select Case Nome11
             Case NPlayer + 1
                 Score1 = PlayerO1
             Case NPlayer + 2
-                PGiocatore2 = PGiocatore1
-                Score2 = PlayerO1
+                PGiocatore1 = NomeNT(1)
+                Score1 = PlayerO1
             Case NPlayer + 3
-                PGiocatore3 = PGiocatore1
-                Score3 = PlayerO1
+                PGiocatore1 = NomeNT(2)
+                Score1 = PlayerO1
         End Select
         Select Case Nome22
             Case NPlayer + 1
-                PGiocatore1 = PGiocatore2
-                Score1 = PlayerO2
+                PGiocatore2 = NomeNT(0)
+                Score2 = PlayerO2
             Case NPlayer + 2
                 Score2 = PlayerO2
             Case NPlayer + 3
-                PGiocatore3 = PGiocatore2
-                Score3 = PlayerO2
+                PGiocatore2 = NomeNT(2)
+                Score2 = PlayerO2
         End Select
         Select Case Min
             Case NPlayer + 1
-                PGiocatore1 = PGiocatore3
-                Score1 = PlayerO3
+                PGiocatore3 = NomeNT(0)
+                Score3 = PlayerO3
             Case NPlayer + 2
-                PGiocatore2 = PGiocatore3
-                Score2 = PlayerO3
+                PGiocatore3 = NomeNT(1)
+                Score3 = PlayerO3
             Case NPlayer + 3
                 Score3 = PlayerO3
         End Select

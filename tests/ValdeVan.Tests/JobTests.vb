@@ -68,20 +68,33 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub ScoreTable_KeepsTheBestPotAndIsReset()
+    Public Sub ScoreTable_RanksTheWinnerAmongTheStoredScoresAndIsReset()
         FreshRegistry()
+        Dim places As String() = {"Primo", "Secondo", "Terzo"}
+        ' A winner at this table ends the hand with well over 110, a loser with at most 80.
+        Dim stored As Action =
+            Sub()
+                For k As Integer = 0 To 2
+                    ValdeVan.My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Nome", places(k), {"Alfa", "Beta", "Gamma"}(k))
+                    ValdeVan.My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Score", "Score" & places(k), {110, 105, 100}(k))
+                Next
+            End Sub
         AfterAWonHand(DialogResult.No,
             Sub(player)
-                Dim best As Integer = Enumerable.Range(0, NPlayer + 1).OrderByDescending(Function(i) Pot(i)).ThenByDescending(Function(i) i).First()
+                Dim best As Integer = Enumerable.Range(0, NPlayer + 1).OrderByDescending(Function(i) Pot(i)).First()
+                Dim names As String() = {lbl(best).Text, "Alfa", "Beta"}
+                Dim scores As Integer() = {Pot(best), 110, 105}
                 Assert.True(Game.gboScore.Visible)
-                Assert.Equal(lbl(best).Text, Game.lblPrimo.Text)
-                Assert.Equal(Pot(best) & " pt", Game.lblScorePrimo.Text)
-                Assert.Equal(lbl(best).Text, ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Nome", "Primo", Nothing))
-                Assert.Equal(Pot(best), CInt(ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Score", "ScorePrimo", Nothing)))
+                Assert.Equal(names, {Game.lblPrimo.Text, Game.lblSecondo.Text, Game.lblTerzo.Text})
+                Assert.Equal(scores.Select(Function(v) v & " pt"), {Game.lblScorePrimo.Text, Game.lblScoreSecondo.Text, Game.lblScoreTerzo.Text})
+                For k As Integer = 0 To 2
+                    Assert.Equal(names(k), ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Nome", places(k), Nothing))
+                    Assert.Equal(scores(k), CInt(ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Score", "Score" & places(k), Nothing)))
+                Next
                 Game.mnuItemScore.PerformClick()
                 Assert.Equal("G1", ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Nome", "Primo", Nothing))
                 Assert.Equal("0", ValdeVan.My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\CCG\Score", "ScorePrimo", Nothing))
-            End Sub)
+            End Sub, stored)
     End Sub
 
     <Fact>

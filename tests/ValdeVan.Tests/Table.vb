@@ -93,13 +93,15 @@ Friend Module Table
     ''' <summary>
     ''' Plays a hand with no name given, at a new table each time, until one ends with the bank paid
     ''' to a winner (a hand may also end with all the money in the bank), then runs check there.
+    ''' Each table runs before first, if given.
     ''' </summary>
-    Public Sub AfterAWonHand(ByVal answer As DialogResult, ByVal check As Action(Of Punter))
+    Public Sub AfterAWonHand(ByVal answer As DialogResult, ByVal check As Action(Of Punter), Optional ByVal before As Action = Nothing)
         Dim won As Boolean = False
         For attempt As Integer = 1 To 3
             AtTheTable(
                 Sub()
                     Game.txtNome.Text = ""
+                    If before IsNot Nothing Then before()
                     Using player As New Punter With {.Answer = answer}
                         Game.btnGo.PerformClick()
                         won = Banco = 0
