@@ -207,7 +207,6 @@ Module modAlviNo
                             End If
 
                         End If
-                        FlagLoopNumber = False
                     Else
                         If FlagUG(K) = False And FlagSG(K) = False Then
                             If FlagChangeCard Then
@@ -222,6 +221,7 @@ Module modAlviNo
                         End If
                     End If
                 Next
+                FlagLoopNumber = False
                 VerificaScartati()
                 ' One seat left in the tournament wins it; every other seat folded wins the hand;
                 ' every seat out means the bank has won.

@@ -68,6 +68,27 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub NumericLoop_FoldsEverySeatOffTheLoopSuit()
+        FreshRegistry()
+        AtTheTable(
+            Sub()
+                ' As after a hand that Pietra won with three cards or more, its ace and king among them.
+                FlagLoopNumber = True
+                Simbolo = "P"
+                Player(0) = "F1"
+                Player(1) = "C1"
+                Player(2) = "P1"
+                Using player As New Punter With {.Answer = DialogResult.No}
+                    Game.btnGo.PerformClick()
+                End Using
+                ' Seats 0 and 1 fold after the ante, so seat 2 takes the bank before anyone bets.
+                Assert.Equal(Posta - 10, Pot(1))
+                Assert.Equal(lblGameWin, lblGame(2).Text)
+                AssertMoneyKept()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ScoreTable_RanksTheWinnerAmongTheStoredScoresAndIsReset()
         FreshRegistry()
         Dim places As String() = {"Primo", "Secondo", "Terzo"}
