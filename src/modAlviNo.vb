@@ -1053,7 +1053,7 @@ L3:
         ' shown, and the function ends without adding to Banco.
         Select Case Err.Number
             Case 13
-                GoTo L1
+                Resume L1
         End Select
         MessageBox.Show("Errore: n. " & Err.Number & " " & Err.Description)
     End Function
