@@ -1575,8 +1575,8 @@ L3:
                     PlayerMaxCarta = -1
                     'Loop Game
                     Info = InfoScopriCarte
-                    frmInfo.ShowDialog()
                     frmInfo.Timer1.Interval = 3000
+                    frmInfo.ShowDialog()
                     If FlagSG(LP1) = False And FlagUG(LP1) = False Then
                         ScopriCarta(LP1, Player(LP1))
                     End If
