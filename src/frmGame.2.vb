@@ -48,14 +48,14 @@ Partial Public Class frmGame
 
             imgRett(i).Visible = True
             ' Text.Last() throws on an empty string, so every seat label up to NPlayer must have
-            ' text. Its last character chooses the even picture set (G2 to G20) or the odd one (G1
+            ' text. Its ending chooses the even picture set (G2 to G20) or the odd one (G1
             ' to G19).
             lbl(i).Visible = True
 
             'attivo i player corrispondenti alla qtà selezionata
-            If lbl(i).Text.Last() = "a" Or lbl(i).Text.Last() = "e" Or lbl(i).Text.Last() = "the" Or
-                lbl(i).Text.Last() = "ey" Or lbl(i).Text.Last() = "ne" Or lbl(i).Text.Last() = "es" Or
-                lbl(i).Text.Last() = "th" Or lbl(i).Text.Last() = "te" Or lbl(i).Text.Last() = "et" Or lbl(i).Text.Last() = "ly" Then
+            If lbl(i).Text.Last() = "a" Or lbl(i).Text.Last() = "e" Or lbl(i).Text.EndsWith("the") Or
+                lbl(i).Text.EndsWith("ey") Or lbl(i).Text.EndsWith("ne") Or lbl(i).Text.EndsWith("es") Or
+                lbl(i).Text.EndsWith("th") Or lbl(i).Text.EndsWith("te") Or lbl(i).Text.EndsWith("et") Or lbl(i).Text.EndsWith("ly") Then
                 ' Seat 0 keeps whatever picture it already has. Any other seat i shows G(2i+2), or
                 ' G2 when Avatar holds that same number, e.g. seat 3 shows G8 unless Avatar = 8.
                 Select Case i
@@ -410,9 +410,9 @@ Partial Public Class frmGame
             lbl(i).Visible = True
 
             'attivo i player corrispondenti alla qtà selezionata
-            If lbl(i).Text.Last() = "a" Or lbl(i).Text.Last() = "e" Or lbl(i).Text.Last() = "the" Or
-                lbl(i).Text.Last() = "ey" Or lbl(i).Text.Last() = "ne" Or lbl(i).Text.Last() = "es" Or
-                lbl(i).Text.Last() = "th" Or lbl(i).Text.Last() = "te" Or lbl(i).Text.Last() = "et" Or lbl(i).Text.Last() = "ly" Then
+            If lbl(i).Text.Last() = "a" Or lbl(i).Text.Last() = "e" Or lbl(i).Text.EndsWith("the") Or
+                lbl(i).Text.EndsWith("ey") Or lbl(i).Text.EndsWith("ne") Or lbl(i).Text.EndsWith("es") Or
+                lbl(i).Text.EndsWith("th") Or lbl(i).Text.EndsWith("te") Or lbl(i).Text.EndsWith("et") Or lbl(i).Text.EndsWith("ly") Then
                 Select Case i
                     Case 0
                     Case 1

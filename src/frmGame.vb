@@ -179,10 +179,10 @@ Partial Public Class frmGame
             lbl(i).Visible = True
             ' Each label must be non-empty here, because Last throws on an empty sequence; a match
             ' picks the even-numbered picture set, otherwise the odd-numbered set.
-            If lbl(i).Text.Last = "a" Or lbl(i).Text.Last = "e" Or lbl(i).Text.Last = "the" Or
-                lbl(i).Text.Last = "ey" Or lbl(i).Text.Last = "ne" Or lbl(i).Text.Last = "es" Or
-                lbl(i).Text.Last = "th" Or lbl(i).Text.Last = "te" Or lbl(i).Text.Last = "et" Or
-                lbl(i).Text.Last = "ly" Then
+            If lbl(i).Text.Last = "a" Or lbl(i).Text.Last = "e" Or lbl(i).Text.EndsWith("the") Or
+                lbl(i).Text.EndsWith("ey") Or lbl(i).Text.EndsWith("ne") Or lbl(i).Text.EndsWith("es") Or
+                lbl(i).Text.EndsWith("th") Or lbl(i).Text.EndsWith("te") Or lbl(i).Text.EndsWith("et") Or
+                lbl(i).Text.EndsWith("ly") Then
                 Select Case i
                     ' Slot 0 gets no picture in either set and keeps the one it already has.
                     Case 0
