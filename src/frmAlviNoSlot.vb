@@ -341,32 +341,31 @@ Public Class frmAlviNoSlot
         Win = 0
         Dim P_Simbol = False
 
-        ' NumPietra counts "C" reels and NumCarta counts "P" reels. The Choice branches below read
-        ' them the same way, so each choice is scored against reels of its own letter; renaming or
-        ' swapping one side alone would break scoring.
+        ' Each count is of the reels showing its own sign, and each choice below is scored against
+        ' the reels of its own letter.
         Select Case SeedCol1
             Case "C"
-                NumPietra += 1
+                NumCarta += 1
             Case "F"
                 NumForbici += 1
             Case "P"
-                NumCarta += 1
+                NumPietra += 1
         End Select
         Select Case SeedCol2
             Case "C"
-                NumPietra += 1
+                NumCarta += 1
             Case "F"
                 NumForbici += 1
             Case "P"
-                NumCarta += 1
+                NumPietra += 1
         End Select
         Select Case SeedCol3
             Case "C"
-                NumPietra += 1
+                NumCarta += 1
             Case "F"
                 NumForbici += 1
             Case "P"
-                NumCarta += 1
+                NumPietra += 1
         End Select
 
         ' One reel of each sign is a free replay: nothing is paid, and Bet, Counter and CounterBet
@@ -383,7 +382,7 @@ Public Class frmAlviNoSlot
             ' with three matches adds 72 + 3 = 75.
             Select Case Choice
                 Case "C"
-                    Select Case NumPietra
+                    Select Case NumCarta
                         Case 3
                             Select Case Bet
                                 Case 1
@@ -436,7 +435,7 @@ Public Class frmAlviNoSlot
                     End Select
 
                 Case "P"
-                    Select Case NumCarta
+                    Select Case NumPietra
                         Case 3
                             Select Case Bet
                                 Case 1
@@ -450,8 +449,8 @@ Public Class frmAlviNoSlot
                                     Credits = Credits + Win + Bet
                             End Select
                         Case 2
-                            ' Here the beating sign is "C", which NumPietra counts.
-                            If (NumPietra = 0) Then
+                            ' Here the beating sign is "C", which NumCarta counts.
+                            If (NumCarta = 0) Then
                                 Select Case Bet
                                     Case 1
                                         Win = 3
@@ -468,7 +467,7 @@ Public Class frmAlviNoSlot
                                 P_Simbol = True
                             End If
                         Case 1
-                            If (NumPietra = 0) Then
+                            If (NumCarta = 0) Then
                                 Select Case Bet
                                     Case 1
                                         Win = 1
@@ -501,8 +500,8 @@ Public Class frmAlviNoSlot
                                     Credits = Credits + Win + Bet
                             End Select
                         Case 2
-                            ' Here the beating sign is "P", which NumCarta counts.
-                            If (NumCarta = 0) Then
+                            ' Here the beating sign is "P", which NumPietra counts.
+                            If (NumPietra = 0) Then
                                 Select Case Bet
                                     Case 1
                                         Win = 3
@@ -519,7 +518,7 @@ Public Class frmAlviNoSlot
                                 P_Simbol = True
                             End If
                         Case 1
-                            If (NumCarta = 0) Then
+                            If (NumPietra = 0) Then
                                 Select Case Bet
                                     Case 1
                                         Win = 1

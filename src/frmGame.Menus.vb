@@ -218,13 +218,13 @@ Partial Public Class frmGame
     End Sub
 
     Private Sub mnuItemEsci_Click(sender As Object, e As EventArgs) Handles mnuItemEsci.Click
-        Dim b As Integer
+        Dim Risposta As Integer
 
         ' MessageBox.Show returns a DialogResult, which is stored as Integer here and compared
         ' with DialogResult.Yes.
-        b = MessageBox.Show(MsgTermina, MsgTitle, MessageBoxButtons.YesNo)
+        Risposta = MessageBox.Show(MsgTermina, MsgTitle, MessageBoxButtons.YesNo)
 
-        If b = DialogResult.Yes Then
+        If Risposta = DialogResult.Yes Then
             gboScore.Visible = False
             ' Closing also runs frmGame_FormClosing, which shows and refreshes frmMain again.
             frmMain.Show()

@@ -153,9 +153,9 @@ Module modAlviNo
         Dim K As Integer
         Dim PlayerNT() As Integer
         Dim PlayerO1, PlayerO2, PlayerO3 As Integer
-        Dim Nome11, Nome22 As Integer
+        Dim IndicePrimo, IndiceSecondo As Integer
         Dim N, Risp As Integer
-        Dim Min As Integer
+        Dim IndiceTerzo As Integer
         Dim i As Integer
         Dim L5, L6, L7 As Integer
         '*************************************************************
@@ -634,37 +634,37 @@ E:
         PlayerO1 = Score1
         PlayerO2 = Score2
         PlayerO3 = Score3
-        Nome11 = NPlayer + 1
-        Nome22 = NPlayer + 2
-        Min = NPlayer + 3
+        IndicePrimo = NPlayer + 1
+        IndiceSecondo = NPlayer + 2
+        IndiceTerzo = NPlayer + 3
         ' Each scan starts from the stored score as its floor and uses >=, so on equal values the
         ' later index wins. A stored score therefore beats a current pot of the same size.
         For i = 0 To (NPlayer + 3)
             If PlayerNT(i) >= PlayerO1 Then
                 PlayerO1 = PlayerNT(i)
-                Nome11 = i
+                IndicePrimo = i
             End If
         Next
 
         For i = 0 To (NPlayer + 3)
-            ' Excluding Nome11 (and Nome22 in the next scan) keeps one entry from filling two
-            ' places.
-            If PlayerNT(i) >= PlayerO2 And i <> Nome11 Then
+            ' Excluding IndicePrimo (and IndiceSecondo in the next scan) keeps one entry from
+            ' filling two places.
+            If PlayerNT(i) >= PlayerO2 And i <> IndicePrimo Then
                 PlayerO2 = PlayerNT(i)
-                Nome22 = i
+                IndiceSecondo = i
             End If
         Next
 
         For i = 0 To (NPlayer + 3)
-            If PlayerNT(i) >= PlayerO3 And i <> Nome11 And i <> Nome22 Then
+            If PlayerNT(i) >= PlayerO3 And i <> IndicePrimo And i <> IndiceSecondo Then
                 PlayerO3 = PlayerNT(i)
-                Min = i
+                IndiceTerzo = i
             End If
         Next
         ' Each place takes the name and score of the entry its scan picked, as stored before any
         ' place was reassigned.
         Dim NomeNT() As String = {PGiocatore1, PGiocatore2, PGiocatore3}
-        Select Case Nome11
+        Select Case IndicePrimo
             Case NPlayer + 1
                 Score1 = PlayerO1
             Case NPlayer + 2
@@ -674,7 +674,7 @@ E:
                 PGiocatore1 = NomeNT(2)
                 Score1 = PlayerO1
         End Select
-        Select Case Nome22
+        Select Case IndiceSecondo
             Case NPlayer + 1
                 PGiocatore2 = NomeNT(0)
                 Score2 = PlayerO2
@@ -684,7 +684,7 @@ E:
                 PGiocatore2 = NomeNT(2)
                 Score2 = PlayerO2
         End Select
-        Select Case Min
+        Select Case IndiceTerzo
             Case NPlayer + 1
                 PGiocatore3 = NomeNT(0)
                 Score3 = PlayerO3
@@ -698,15 +698,15 @@ E:
         ' A place won by a seat takes that seat's label and pot, overriding whatever the Select
         ' Case blocks above put there.
         For i = 0 To NPlayer
-            If Nome11 = i Then
+            If IndicePrimo = i Then
                 PGiocatore1 = lbl(i).Text
                 Score1 = Pot(i)
             End If
-            If Nome22 = i Then
+            If IndiceSecondo = i Then
                 PGiocatore2 = lbl(i).Text
                 Score2 = Pot(i)
             End If
-            If Min = i Then
+            If IndiceTerzo = i Then
                 PGiocatore3 = lbl(i).Text
                 Score3 = Pot(i)
             End If
@@ -1448,7 +1448,7 @@ L3:
     ''' </summary>
     Public Sub LoopGame(ByVal LPartita As Integer, ByVal LPlayer1 As Integer, ByVal LPlayer2 As Integer, ByVal LPlayer3 As Integer)
 
-        Dim My1, My2, My3 As String
+        Dim Seme1, Seme2, Seme3 As String
         Dim x As Integer
         For x = 0 To NPlayer
             Bet(x) = 0
@@ -1588,10 +1588,10 @@ L3:
                     End If
                     ' The three leaders hold different suits, so they are distinct seats and these
                     ' letters are their cards' suits.
-                    My1 = Left(ShuffleCard(0), 1)
-                    My2 = Left(ShuffleCard(1), 1)
-                    My3 = Left(ShuffleCard(2), 1)
-                    LoopSeme(My1, My2, My3)
+                    Seme1 = Left(ShuffleCard(0), 1)
+                    Seme2 = Left(ShuffleCard(1), 1)
+                    Seme3 = Left(ShuffleCard(2), 1)
+                    LoopSeme(Seme1, Seme2, Seme3)
                     'Passerrella
                     If PlayerMaxPietra >= 0 Then
                         If FlagSG(Int(PlayerMaxPietra)) Then
@@ -1916,7 +1916,7 @@ L3:
         GeneraNomi = Item(randomNext)
     End Function
     Public Sub SetImgBackground()
-        Dim actualDO, Actualmn As String
+        Dim actualMonth, actualDay As String
         Dim x As Integer = 4
         Randomize()
         Dim ch As Integer = CInt(Int(x * Rnd() + 1))
@@ -1934,41 +1934,41 @@ L3:
         End Select
         ' The date checks run after the random pick, and the Easter check runs last, so a matching
         ' day overrides the random background.
-        actualDO = CStr(Now.Month)
-        Actualmn = CStr(Now.Day)
-        Select Case actualDO
+        actualMonth = CStr(Now.Month)
+        actualDay = CStr(Now.Day)
+        Select Case actualMonth
             Case 1 ' gennaio
-                Select Case Actualmn
+                Select Case actualDay
                     Case 1 'capodanno
                         frmGame.BackgroundImage = My.Resources.AmbienteCapodanno
                     Case 6 'Epifania
                         frmGame.BackgroundImage = My.Resources.AmbienteBefana
                 End Select
             Case 4 ' Aprile
-                Select Case Actualmn
+                Select Case actualDay
                     Case 1 'aprile fish
                         frmGame.BackgroundImage = My.Resources.AmbienteFish
                 End Select
             Case 8 'agosto
-                Select Case Actualmn
+                Select Case actualDay
                     Case 15
                         frmGame.BackgroundImage = My.Resources.AmbienteFerragosto
                 End Select
             Case 10
-                Select Case Actualmn
+                Select Case actualDay
                     Case 31
                         frmGame.BackgroundImage = My.Resources.AmbienteHalloween
                 End Select
             Case 12
-                Select Case Actualmn
+                Select Case actualDay
                     Case 25
                         frmGame.BackgroundImage = My.Resources.AmbienteXMas
                 End Select
         End Select
-        Select Case actualDO
+        Select Case actualMonth
             ' Easter is computed in the Gregorian calendar for the current year.
             Case easter_calc.EasterDate(Now.Year, easter_calc.CalendarType.Gregorian).Month
-                Select Case Actualmn
+                Select Case actualDay
                     Case easter_calc.EasterDate(Now.Year, easter_calc.CalendarType.Gregorian).Day
                         frmGame.BackgroundImage = My.Resources.AmbienteEaster
                 End Select
