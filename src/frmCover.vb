@@ -89,15 +89,9 @@ Public Class frmCover
         ' Strings come from the current UI culture.
         nuovaRisorsa = New Global.System.Resources.ResourceManager("ValdeVan.frmCover", GetType(frmCover).Assembly)
 
-        Dim stringa As String
-        stringa = nuovaRisorsa.GetString("this.text")
-        Me.Text = stringa
-
-        stringa = nuovaRisorsa.GetString("btnChiudi.Text")
-        btnChiudi.Text = stringa
-
-        stringa = nuovaRisorsa.GetString("gboCover.Text")
-        gboCover.Text = stringa
+        Me.Text = nuovaRisorsa.GetString("this.text")
+        btnChiudi.Text = nuovaRisorsa.GetString("btnChiudi.Text")
+        gboCover.Text = nuovaRisorsa.GetString("gboCover.Text")
 
     End Sub
 

@@ -91,7 +91,6 @@ Partial Public Class frmGame
             NLoopOld = 0
             PartitaAttuale = 0
             PartitaAttualeOld = 0
-            PartitaAttuale = 0
             ' Index 0 is cleared here because the loop below starts at 1; FlagSG, FlagUG and lbl
             ' must hold at least indices 0 to 9.
             FlagSG(0) = False
@@ -131,7 +130,6 @@ Partial Public Class frmGame
                 NLoopOld = 0
                 PartitaAttuale = 0
                 PartitaAttualeOld = 0
-                PartitaAttuale = 0
                 FlagSG(0) = False
                 FlagUG(0) = False
                 For i As Integer = 1 To 9

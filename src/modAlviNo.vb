@@ -14,8 +14,8 @@ Module modAlviNo
     Public Const NCard As Integer = 39
     Public Simbolo As String
     Public DefaultLang As String
-    Public OrdCard(38) As String
-    Public ShuffleCard(38) As String
+    Public OrdCard(NCard - 1) As String
+    Public ShuffleCard(NCard - 1) As String
     Public CurDir As String = My.Application.Info.DirectoryPath
     Public Avatar As Integer = 3
 
@@ -169,7 +169,7 @@ Module modAlviNo
         ' After a hand that everyone folded, FlagBanco carries the bank over and skips the ante.
         If FlagBanco = False Then
             Banco = 0
-            PuntataIniziale() 'Punto B
+            PuntataIniziale()
         End If
         While 1
             If FlagLoopNumber = True Then
@@ -370,21 +370,21 @@ Module modAlviNo
             End If
             'Passerrella
             If PlayerMaxPietra >= 0 Then
-                If FlagSG(Int(PlayerMaxPietra)) Then
+                If FlagSG(PlayerMaxPietra) Then
                     NPietra = 0
                 End If
             Else
                 NPietra = 0
             End If
             If PlayerMaxForbici >= 0 Then
-                If FlagSG(Int(PlayerMaxForbici)) Then
+                If FlagSG(PlayerMaxForbici) Then
                     NForbici = 0
                 End If
             Else
                 NForbici = 0
             End If
             If PlayerMaxCarta >= 0 Then
-                If FlagSG(Int(PlayerMaxCarta)) Then
+                If FlagSG(PlayerMaxCarta) Then
                     Ncarta = 0
                 End If
             Else
@@ -404,7 +404,7 @@ Module modAlviNo
                     ' LoopNumber runs, bets are cleared and a new deck is dealt.
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxPietra))
+                    Winner(PlayerMaxPietra)
                 End If
             End If
             If NPietra = 0 And NForbici > 0 And Ncarta = 0 Then
@@ -413,7 +413,7 @@ Module modAlviNo
                     Simbolo = "F"
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxForbici))
+                    Winner(PlayerMaxForbici)
                 End If
             End If
             If NPietra = 0 And NForbici = 0 And Ncarta > 0 Then
@@ -422,7 +422,7 @@ Module modAlviNo
                     Simbolo = "C"
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxCarta))
+                    Winner(PlayerMaxCarta)
                 End If
             End If
             If NPietra > 0 And NForbici > 0 And Ncarta = 0 Then
@@ -431,7 +431,7 @@ Module modAlviNo
                     Simbolo = "P"
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxPietra))
+                    Winner(PlayerMaxPietra)
                 End If
             End If
             If NPietra > 0 And NForbici = 0 And Ncarta > 0 Then
@@ -440,7 +440,7 @@ Module modAlviNo
                     Simbolo = "C"
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxCarta))
+                    Winner(PlayerMaxCarta)
                 End If
             End If
             If NPietra = 0 And NForbici > 0 And Ncarta > 0 Then
@@ -449,7 +449,7 @@ Module modAlviNo
                     Simbolo = "F"
                     Continue While
                 Else
-                    Winner(Int(PlayerMaxForbici))
+                    Winner(PlayerMaxForbici)
                 End If
             End If
             ' All three suits survived the pass, so no suit wins. The three suit leaders go on to
@@ -460,8 +460,8 @@ Module modAlviNo
                 If PlayerMaxPietra = -1 Then
                     L5 = -1
                 Else
-                    If FlagSG(Int(PlayerMaxPietra)) = False Then
-                        L5 = Int(PlayerMaxPietra)
+                    If FlagSG(PlayerMaxPietra) = False Then
+                        L5 = PlayerMaxPietra
                     Else
                         L5 = -1
                     End If
@@ -470,8 +470,8 @@ Module modAlviNo
                 If PlayerMaxForbici = -1 Then
                     L6 = -1
                 Else
-                    If FlagSG(Int(PlayerMaxForbici)) = False Then
-                        L6 = Int(PlayerMaxForbici)
+                    If FlagSG(PlayerMaxForbici) = False Then
+                        L6 = PlayerMaxForbici
                     Else
                         L6 = -1
                     End If
@@ -480,8 +480,8 @@ Module modAlviNo
                 If PlayerMaxCarta = -1 Then
                     L7 = -1
                 Else
-                    If FlagSG(Int(PlayerMaxCarta)) = False Then
-                        L7 = Int(PlayerMaxCarta)
+                    If FlagSG(PlayerMaxCarta) = False Then
+                        L7 = PlayerMaxCarta
                     Else
                         L7 = -1
                     End If
@@ -733,32 +733,18 @@ E:
     ''' </summary>
     Public Sub GeneraCard()
         Dim i, K As Integer
-        Dim strSeme As String = ""
-        Dim strSeme1 As String
-        Dim strNumber As String
         i = 0
-        For K = 0 To 38
+        For K = 0 To NCard - 1
             Select Case K
                 Case 0 To 12
                     i = K + 1
-                    strSeme = "P"
-                    strNumber = CStr(i)
-                    strSeme1 = strSeme & strNumber
-                    OrdCard(K) = strSeme1
+                    OrdCard(K) = "P" & CStr(i)
                 Case 13 To 25
                     i = K - 12
-                    strSeme = "F"
-                    strNumber = CStr(i)
-                    strSeme1 = strSeme & strNumber
-                    OrdCard(K) = strSeme1
-                ' Select Case takes the first matching Case, so K = 25 is already taken by the F
-                ' branch above and this branch only sees 26..38. That gives C1..C13 from K - 25.
-                Case 25 To 38
+                    OrdCard(K) = "F" & CStr(i)
+                Case 26 To 38
                     i = K - 25
-                    strSeme = "C"
-                    strNumber = CStr(i)
-                    strSeme1 = strSeme & strNumber
-                    OrdCard(K) = strSeme1
+                    OrdCard(K) = "C" & CStr(i)
             End Select
         Next
         MescolaCard()
@@ -772,7 +758,7 @@ E:
         For j = 1 To NCard Step 1
             On Error GoTo L0
             ' Generate random value between 1 and 39.
-            randomNext = CInt(Int((39 * Rnd()) + 1))
+            randomNext = CInt(Int((NCard * Rnd()) + 1))
             colReturn.Add(randomNext, CStr(randomNext))
 L0:
             ' 457 is the Collection error for a key that is already present. Stepping j back makes
@@ -941,7 +927,6 @@ L4:
                     lblPot(N).Text = lblPot1 & " " & Pot(N)
                     lblPot(N).Visible = True
                     lblBet(N).Text = lblBet1 & " " & Bet(N)
-                    lblBet(N).Text = lblBet1 & " " & Bet(N)
                     lblChip(N).Text = Bet(N)
                     lblBet(N).Visible = False
                     If Bet(N) > 0 Then
@@ -978,7 +963,7 @@ L4:
                         If frmGame.chkSound.Checked = True Then
                             My.Computer.Audio.Play(My.Resources.Rilancio, AudioPlayMode.WaitToComplete)
                         End If
-                        lblGame(N).Text = lblGameRilancio & " " & CInt(Puntata - Rilancio)
+                        lblGame(N).Text = lblGameRilancio & " " & (Puntata - Rilancio)
                         lblGame(N).ForeColor = Color.LightSalmon
                         lblGame(N).BringToFront()
                         lblChip(N).Text = Puntata
@@ -996,7 +981,7 @@ L4:
                     lblGame(N).BringToFront()
                     ' Later players must now match this amount, in Turno and again in
                     ' AllineaRilanci.
-                    Rilancio = CInt(Puntata)
+                    Rilancio = Puntata
                     FlagSG(N) = False
                 ElseIf Pot(N) < Rilancio Then
                     FlagSG(N) = True
@@ -1271,14 +1256,11 @@ L3:
     Public Sub ScopriCarta(ByVal N As Integer, ByVal Carta As String)
         Dim CartaScoperta As String
         CartaScoperta = Carta
-        ' FlagUG(N) = 0 is the same test as FlagUG(N) = False.
-        If FlagSG(N) = False And FlagUG(N) = 0 Then
+        If FlagSG(N) = False And FlagUG(N) = False Then
             If DefaultLang <> "it-IT" Then
-                Dim tmpCart As String
                 ' Right(Carta, 2) is a two-digit rank only for ranks 10..13, so only 11, 12 and 13
                 ' take the "_en" image outside Italian.
-                tmpCart = Right(Carta, 2)
-                Select Case tmpCart
+                Select Case Right(Carta, 2)
                     Case "11", "12", "13"
                         CartaScoperta = Carta & "_en"
                     Case Else
@@ -1417,7 +1399,7 @@ L3:
             WinImg = imgG(Gi).Image
             frmWin.tmrWin.Interval = 10000
             frmWin.ShowDialog()
-            lblPot(Gi).Text = lblPot1 & CInt(Pot(Gi) + Banco)
+            lblPot(Gi).Text = lblPot1 & (Pot(Gi) + Banco)
             Pot(Gi) = Pot(Gi) + Banco
             Banco = 0
             frmGame.lblBanco.Text = Banco
@@ -1472,7 +1454,6 @@ L3:
                     lblPot(x).Visible = True
                     lblGame(x).Text = lblGameGioco
                     lblGame(x).Visible = False
-                    lblBet(x).Visible = False
                     lblBet(x).Visible = False
                     lblChip(x).Visible = False
                 End If
@@ -1594,21 +1575,21 @@ L3:
                     LoopSeme(Seme1, Seme2, Seme3)
                     'Passerrella
                     If PlayerMaxPietra >= 0 Then
-                        If FlagSG(Int(PlayerMaxPietra)) Then
+                        If FlagSG(PlayerMaxPietra) Then
                             NPietra = 0
                         End If
                     Else
                         NPietra = 0
                     End If
                     If PlayerMaxForbici >= 0 Then
-                        If FlagSG(Int(PlayerMaxForbici)) Then
+                        If FlagSG(PlayerMaxForbici) Then
                             NForbici = 0
                         End If
                     Else
                         NForbici = 0
                     End If
                     If PlayerMaxCarta >= 0 Then
-                        If FlagSG(Int(PlayerMaxCarta)) Then
+                        If FlagSG(PlayerMaxCarta) Then
                             Ncarta = 0
                         End If
                     Else
@@ -1616,29 +1597,29 @@ L3:
                     End If
                     ' Same suit rules as the main round, but without the numeric-loop check.
                     If NPietra > 0 And NForbici = 0 And Ncarta = 0 Then
-                        Winner(Int(PlayerMaxPietra))
+                        Winner(PlayerMaxPietra)
                     End If
                     If NPietra = 0 And NForbici > 0 And Ncarta = 0 Then
-                        Winner(Int(PlayerMaxForbici))
+                        Winner(PlayerMaxForbici)
                     End If
                     If NPietra = 0 And NForbici = 0 And Ncarta > 0 Then
-                        Winner(Int(PlayerMaxCarta))
+                        Winner(PlayerMaxCarta)
                     End If
                     If NPietra > 0 And NForbici > 0 And Ncarta = 0 Then
-                        Winner(Int(PlayerMaxPietra))
+                        Winner(PlayerMaxPietra)
                     End If
                     If NPietra > 0 And NForbici = 0 And Ncarta > 0 Then
-                        Winner(Int(PlayerMaxCarta))
+                        Winner(PlayerMaxCarta)
                     End If
                     If NPietra = 0 And NForbici > 0 And Ncarta > 0 Then
-                        Winner(Int(PlayerMaxForbici))
+                        Winner(PlayerMaxForbici)
                     End If
                     If NPietra > 0 And NForbici > 0 And Ncarta > 0 Then
                         If PlayerMaxPietra = -1 Then
                             LP1 = -1
                         Else
-                            If FlagSG(Int(PlayerMaxPietra)) = False Then
-                                LP1 = Int(PlayerMaxPietra)
+                            If FlagSG(PlayerMaxPietra) = False Then
+                                LP1 = PlayerMaxPietra
                             Else
                                 LP1 = -1
                             End If
@@ -1646,8 +1627,8 @@ L3:
                         If PlayerMaxForbici = -1 Then
                             LP2 = -1
                         Else
-                            If FlagSG(Int(PlayerMaxForbici)) = False Then
-                                LP2 = Int(PlayerMaxForbici)
+                            If FlagSG(PlayerMaxForbici) = False Then
+                                LP2 = PlayerMaxForbici
                             Else
                                 LP2 = -1
                             End If
@@ -1655,8 +1636,8 @@ L3:
                         If PlayerMaxCarta = -1 Then
                             LP3 = -1
                         Else
-                            If FlagSG(Int(PlayerMaxCarta)) = False Then
-                                LP3 = Int(PlayerMaxCarta)
+                            If FlagSG(PlayerMaxCarta) = False Then
+                                LP3 = PlayerMaxCarta
                             Else
                                 LP3 = -1
                             End If
@@ -1900,7 +1881,7 @@ L3:
     ''' </summary>
     Public Function GeneraNomi(ByVal K As Integer) As String
         Dim i, randomNext As Integer
-        Dim Item(10000) As String
+        Dim Item() As String
         Randomize()
         Select Case DefaultLang
             Case "en"
@@ -1980,37 +1961,37 @@ L3:
     ''' </summary>
     Public Sub CambiaCover(ByVal NN As Integer)
         If IsNothing(Cover) Then
-            Cover = CStr(0)
+            Cover = "0"
         End If
         Select Case Cover
-            Case CStr(0)
+            Case "0"
                 imgCard(NN).Image = My.Resources.cover_logo
                 frmGame.imgCover.Image = My.Resources.cover_logo
-            Case CStr(1)
+            Case "1"
                 imgCard(NN).Image = My.Resources.cover6
                 frmGame.imgCover.Image = My.Resources.cover6
-            Case CStr(2)
+            Case "2"
                 imgCard(NN).Image = My.Resources.cover7
                 frmGame.imgCover.Image = My.Resources.cover7
-            Case CStr(3)
+            Case "3"
                 imgCard(NN).Image = My.Resources.cover9
                 frmGame.imgCover.Image = My.Resources.cover9
-            Case CStr(4)
+            Case "4"
                 imgCard(NN).Image = My.Resources.cover8
                 frmGame.imgCover.Image = My.Resources.cover8
-            Case CStr(5)
+            Case "5"
                 imgCard(NN).Image = My.Resources.cover5
                 frmGame.imgCover.Image = My.Resources.cover5
-            Case CStr(6)
+            Case "6"
                 imgCard(NN).Image = My.Resources.cover3
                 frmGame.imgCover.Image = My.Resources.cover3
-            Case CStr(7)
+            Case "7"
                 imgCard(NN).Image = My.Resources.cover10
                 frmGame.imgCover.Image = My.Resources.cover10
-            Case CStr(8)
+            Case "8"
                 imgCard(NN).Image = My.Resources.cover4
                 frmGame.imgCover.Image = My.Resources.cover4
-            Case CStr(9)
+            Case "9"
                 imgCard(NN).Image = My.Resources.cover2
                 frmGame.imgCover.Image = My.Resources.cover2
         End Select
